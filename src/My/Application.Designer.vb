@@ -1,0 +1,14 @@
+Option Strict On
+Option Explicit On
+
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.ArabicKeyboard.Form1
+        End Sub
+
+    End Class
+
+End Namespace
