@@ -123,7 +123,7 @@ Partial Public Class Form1
             isShiftPressed = True
         ElseIf lastKeyCode.Equals("ControlKey") Then
             isCtrlPressed = True
-        ElseIf lastKeyCode.Equals("Return") Then
+        ElseIf lastKeyCode.Equals("Return") Or lastKeyCode.Equals("Enter") Then
             ' Text is always appended at the end of the box, whatever the caret position.
             RichTextBox1.Text = RichTextBox1.Text & vbNewLine
         ElseIf lastKeyCode.Equals("Space") Then
