@@ -67,8 +67,8 @@ Public Class Form2
         comboConfigurations.Items.Clear()
         For Each current As String In Directory.GetFiles(path)
             Dim name As String = getFileName(current)
-            ' getFileName returns Nothing for a path with no backslash, and such entries are
-            ' skipped.
+            ' getFileName returns Nothing for a path with no backslash or slash, and such entries
+            ' are skipped.
             If Not String.IsNullOrEmpty(name) Then
                 If Not comboConfigurations.Items.Contains(name) Then
                     comboConfigurations.Items.Add(name)
@@ -138,7 +138,7 @@ Public Class Form2
     End Function
 
     Public Function getFileName(ByVal fullPath As String)
-        Dim index As Integer = fullPath.LastIndexOf("\")
+        Dim index As Integer = fullPath.LastIndexOfAny({"\"c, "/"c})
         If index >= 0 Then
             Return fullPath.Substring(index + 1)
         End If
