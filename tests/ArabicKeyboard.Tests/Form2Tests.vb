@@ -126,8 +126,7 @@ Public Class Form2Tests
                 Try
                     settings.getCombo("AL").Text = "ب"
                     settings.save("defaulttest")
-                    settings.comboConfigurations.Text = "Phonetic.dat"
-                    settings.ToolStripButton1.PerformClick()
+                    Restore(settings)
                     settings.comboConfigurations.Text = "defaulttest.dat"
                     settings.ToolStripButton5.PerformClick()
                     Assert.Equal("defaulttest.dat", File.ReadAllLines(defaultFile)(0))
