@@ -318,6 +318,10 @@ Public Class Form2
         ' pairs with entry n of arabicList.
         Form1.englishList = alphabets
         Form1.arabicList = mappings
+        ' Mono puts labels with an empty text behind the key pictures, so every label comes to the front.
+        For Each ctrl As Control In New ArrayList(Form1.Controls)
+            If TypeOf ctrl Is Label Then ctrl.BringToFront()
+        Next
     End Sub
 
     Public Sub deleteConfig()
