@@ -58,6 +58,8 @@ Partial Public Class Form1
             ToolStripButton2.Text = "Disable"
         Else
             RichTextBox1.Enabled = False
+            ' Mono leaves the focus on the disabled box, which would still take typed keys raw.
+            Focus()
             ToolStripButton2.Text = "Enable"
         End If
         ' This keeps isEnabled in step with the text box, which myKeyDown and myKeyUp read.

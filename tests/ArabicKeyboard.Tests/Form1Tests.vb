@@ -1,6 +1,7 @@
 Imports System.Drawing
 
 ''' <summary>The jobs of the main window, Form1 "Arabic Typing", with the shipped Phonetic layout.</summary>
+<Collection("Forms")>
 Public Class Form1Tests
 
     <Fact>
@@ -91,10 +92,13 @@ Public Class Form1Tests
                     Assert.True(f.RichTextBox1.Enabled)
                     Assert.Equal("Disable", f.ToolStripButton2.Text)
                     Assert.Equal("", Typed(Keys.A))
+                    f.RichTextBox1.Focus()
+                    Assert.True(f.RichTextBox1.Focused)
                 Finally
                     f.ToolStripButton2.PerformClick()
                 End Try
                 Assert.False(f.RichTextBox1.Enabled)
+                Assert.False(f.RichTextBox1.Focused)
                 Assert.Equal("Enable", f.ToolStripButton2.Text)
                 Assert.Equal("ا", Typed(Keys.A))
             End Sub)
