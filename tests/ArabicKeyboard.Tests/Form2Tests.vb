@@ -2,6 +2,7 @@
 ''' The jobs of the layout editor, Form2 "Configure Keyboard". Each test removes the layout files it
 ''' writes and opens the shipped layout again.
 ''' </summary>
+<Collection("Forms")>
 Public Class Form2Tests
 
     Private Shared Function LayoutFile(name As String) As String

@@ -100,3 +100,23 @@ Public Module Ui
         Return Path.Combine(Application.StartupPath, name)
     End Function
 End Module
+
+''' <summary>
+''' Disposes the program's forms when the tests end: under Mono, a form left undisposed may be
+''' finalized after GDI+ has shut down, and that fails the run.
+''' </summary>
+Public Class FormsFixture
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(Sub()
+                Global.ArabicKeyboard.My.MyProject.Forms.Form2 = Nothing
+                Global.ArabicKeyboard.My.MyProject.Forms.Form1 = Nothing
+            End Sub)
+    End Sub
+End Class
+
+<CollectionDefinition("Forms")>
+Public Class FormsCollection
+    Implements ICollectionFixture(Of FormsFixture)
+End Class
