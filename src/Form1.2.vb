@@ -86,7 +86,8 @@ Partial Public Class Form1
 
     Private Sub CopyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         ' Unicode format keeps the Arabic characters intact on the clipboard.
-        Clipboard.SetText(RichTextBox1.Text, TextDataFormat.UnicodeText)
+        ' SetText rejects empty text, so an empty box leaves the clipboard as it is.
+        If RichTextBox1.Text <> "" Then Clipboard.SetText(RichTextBox1.Text, TextDataFormat.UnicodeText)
     End Sub
 
     Private Sub ShowKeyboardToolStripMenuItem_Click(sender As System.Object, e As EventArgs) Handles ShowKeyboardToolStripMenuItem.Click

@@ -142,6 +142,9 @@ Public Class Form1Tests
                 Typed(Keys.S, Keys.A, Keys.L, Keys.A, Keys.M)
                 MainForm().CopyToolStripMenuItem.PerformClick()
                 Assert.Equal("سالام", Clipboard.GetText(TextDataFormat.UnicodeText))
+                MainForm().NewToolStripMenuItem.PerformClick()
+                MainForm().CopyToolStripMenuItem.PerformClick()
+                Assert.Equal("سالام", Clipboard.GetText(TextDataFormat.UnicodeText))
             End Sub)
     End Sub
 
