@@ -336,11 +336,13 @@ Partial Public Class Form1
 #Region "TOOLBAR MENU CODE"
 
     Sub zoom()
-        RichTextBox1.ZoomFactor = RichTextBox1.ZoomFactor + 1
+        ' ZoomFactor must stay below 64, so zooming in stops at 63.
+        If RichTextBox1.ZoomFactor < 63 Then RichTextBox1.ZoomFactor = RichTextBox1.ZoomFactor + 1
     End Sub
 
     Sub zoomOut()
-        RichTextBox1.ZoomFactor = RichTextBox1.ZoomFactor - 1
+        ' ZoomFactor must stay above 1/64, so zooming out stops at 1.
+        If RichTextBox1.ZoomFactor > 1 Then RichTextBox1.ZoomFactor = RichTextBox1.ZoomFactor - 1
     End Sub
 
 #End Region

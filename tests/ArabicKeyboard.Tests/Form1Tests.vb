@@ -113,6 +113,11 @@ Public Class Form1Tests
                 Assert.Equal(zoom + 1, f.RichTextBox1.ZoomFactor)
                 f.ToolStripButton4.PerformClick()
                 Assert.Equal(zoom, f.RichTextBox1.ZoomFactor)
+                For i = 1 To 3
+                    f.ToolStripButton4.PerformClick()
+                Next
+                Assert.Equal(1.0F, f.RichTextBox1.ZoomFactor)
+                f.RichTextBox1.ZoomFactor = zoom
             End Sub)
     End Sub
 
