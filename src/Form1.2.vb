@@ -147,7 +147,7 @@ Partial Public Class Form1
                 If isShiftPressed Then
                     lastkey = lastKeyCode & "U"
                     translation = getTranslation(lastkey)
-                    If String.IsNullOrEmpty(translation) Then
+                    If String.IsNullOrEmpty(translation) Or Not englishList.Contains(lastkey) Then
                         lastkey = lastKeyCode & "L"
                         translation = getTranslation(lastkey)
                     End If

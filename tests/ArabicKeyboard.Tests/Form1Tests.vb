@@ -47,6 +47,10 @@ Public Class Form1Tests
                     f.arabicList.RemoveAt(id)
                     Assert.Equal("?", Typed(Keys.A))
                     Assert.Equal("ب", Typed(Keys.B))
+                    id = f.englishList.IndexOf("BU")
+                    f.englishList.RemoveAt(id)
+                    f.arabicList.RemoveAt(id)
+                    Assert.Equal("ب", Typed(Keys.ShiftKey, Keys.B))
                 Finally
                     f.englishList = english
                     f.arabicList = arabic
