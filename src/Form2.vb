@@ -47,6 +47,7 @@ Public Class Form2
             val = sr.ReadLine.Trim
             nonLetters.Add(val)
         Loop
+        sr.Close()
 
     End Sub
 
