@@ -214,7 +214,6 @@ Partial Public Class Form1
         ' translation in the other. A missing key yields "?" rather than an empty string.
         Dim id As Integer = englishList.IndexOf(engAlpha)
         If id >= 0 Then
-            Dim transl As String = CStr(arabicList(id))
             Return CStr(arabicList(id))
         End If
 
@@ -223,7 +222,7 @@ Partial Public Class Form1
     End Function
 
     Public Function getCharacter(c As Keys) As String
-        Return DirectCast(c, Keys).ToString
+        Return c.ToString
 
     End Function
 
@@ -233,14 +232,12 @@ Partial Public Class Form1
     ''' </summary>
     Public Function isAlphabet(c As String) As Boolean
         Dim val As Integer
-        Dim temp As String
-        temp = c
 
-        If temp.Length > 1 Then
+        If c.Length > 1 Then
             Return False
         End If
 
-        val = Convert.ToInt32(temp.ToCharArray()(0))
+        val = Convert.ToInt32(c.ToCharArray()(0))
 
         If val < 91 And val > 64 Then
             Return True
@@ -263,7 +260,7 @@ Partial Public Class Form1
             Return False
         End If
         Try
-            Dim num As Integer = Integer.Parse(c.Substring(1, 1))
+            Integer.Parse(c.Substring(1, 1))
 
             Return True
         Catch ex As Exception
@@ -353,13 +350,9 @@ Partial Public Class Form1
     Sub showKeyboard(ByVal b As Boolean)
         isKeyboardVisible = b
         If b Then
-            Dim a = Me
-
-            a.SetBounds(Me.Location.X, Me.Location.Y, Me.Size.Width, 675)
+            SetBounds(Me.Location.X, Me.Location.Y, Me.Size.Width, 675)
         Else
-            Dim a = Me
-            a.SetBounds(Me.Location.X, Me.Location.Y _
-            , Me.Size.Width, 457)
+            SetBounds(Me.Location.X, Me.Location.Y, Me.Size.Width, 457)
         End If
     End Sub
 
