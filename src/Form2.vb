@@ -64,9 +64,8 @@ Public Class Form2
     End Sub
 
     Public Sub loadConfigs()
-        Dim path As String = basePath
         comboConfigurations.Items.Clear()
-        For Each current As String In Directory.GetFiles(path)
+        For Each current As String In Directory.GetFiles(basePath)
             Dim name As String = getFileName(current)
             ' getFileName returns Nothing for a path with no backslash or slash, and such entries
             ' are skipped.
@@ -138,7 +137,7 @@ Public Class Form2
         Return Nothing
     End Function
 
-    Public Function getFileName(ByVal fullPath As String)
+    Public Function getFileName(ByVal fullPath As String) As String
         Dim index As Integer = fullPath.LastIndexOfAny({"\"c, "/"c})
         If index >= 0 Then
             Return fullPath.Substring(index + 1)
@@ -160,7 +159,7 @@ Public Class Form2
 
         'Add for u
         For i As Integer = Asc("A") To Asc("Z")
-            Dim key_for_u As String = CType((Convert.ToChar(i)).ToString() + "U", String)
+            Dim key_for_u As String = Convert.ToChar(i).ToString() + "U"
             Dim c As ComboBox = getCombo(key_for_u)
             Dim val As String = sr.ReadLine()
             ' A value not in the list, such as text typed by hand and saved, gives -1 here.
@@ -171,7 +170,7 @@ Public Class Form2
 
         'Add for l
         For i As Integer = Asc("A") To Asc("Z")
-            Dim key_for_l As String = CType((Convert.ToChar(i)).ToString() + "L", String)
+            Dim key_for_l As String = Convert.ToChar(i).ToString() + "L"
 
             Dim c As ComboBox = getCombo(key_for_l)
             Dim val As String = sr.ReadLine()
@@ -181,7 +180,7 @@ Public Class Form2
 
         'Add for c
         For i As Integer = Asc("A") To Asc("Z")
-            Dim key_for_c As String = CType((Convert.ToChar(i)).ToString() + "C", String)
+            Dim key_for_c As String = Convert.ToChar(i).ToString() + "C"
 
             Dim c As ComboBox = getCombo(key_for_c)
             Dim val As String = sr.ReadLine()
@@ -223,7 +222,7 @@ Public Class Form2
             ' Asc("A") to Asc("Z") is 65 to 90, so 65 builds the name "AU". getCombo returns
             ' Nothing for a missing name, so each such box must exist on the form.
             For i As Integer = Asc("A") To Asc("Z")
-                Dim key_u As String = CType(Convert.ToChar(i).ToString() + "U", String)
+                Dim key_u As String = Convert.ToChar(i).ToString() + "U"
                 Dim c As ComboBox = getCombo(key_u)
 
                 ' Text is written, not the selected item, so whatever the user typed into the box
@@ -231,7 +230,7 @@ Public Class Form2
                 sw.WriteLine(c.Text)
             Next
             For i As Integer = Asc("A") To Asc("Z")
-                Dim key_l As String = CType(Convert.ToChar(i).ToString() + "L", String)
+                Dim key_l As String = Convert.ToChar(i).ToString() + "L"
                 Dim c As ComboBox = getCombo(key_l)
 
 
@@ -240,7 +239,7 @@ Public Class Form2
 
             'Add for c
             For i As Integer = Asc("A") To Asc("Z")
-                Dim key_for_c As String = CType((Convert.ToChar(i)).ToString() + "C", String)
+                Dim key_for_c As String = Convert.ToChar(i).ToString() + "C"
 
                 Dim c As ComboBox = getCombo(key_for_c)
                 sw.WriteLine(c.Text)
@@ -276,7 +275,7 @@ Public Class Form2
         Dim mappings As New ArrayList
 
         For i As Integer = Asc("A") To Asc("Z")
-            Dim key_u As String = CType(Convert.ToChar(i).ToString() + "U", String)
+            Dim key_u As String = Convert.ToChar(i).ToString() + "U"
             Dim cu As ComboBox = getCombo(key_u)
             alphabets.Add(key_u)
             mappings.Add(cu.Text)
@@ -285,7 +284,7 @@ Public Class Form2
         Next
 
         For i As Integer = Asc("A") To Asc("Z")
-            Dim key_l As String = CType(Convert.ToChar(i).ToString() + "L", String)
+            Dim key_l As String = Convert.ToChar(i).ToString() + "L"
             Dim cl As ComboBox = getCombo(key_l)
             alphabets.Add(key_l)
             mappings.Add(cl.Text)
@@ -296,7 +295,7 @@ Public Class Form2
         Next
 
         For i As Integer = Asc("A") To Asc("Z")
-            Dim key_for_c As String = CType((Convert.ToChar(i)).ToString() + "C", String)
+            Dim key_for_c As String = Convert.ToChar(i).ToString() + "C"
 
             Dim c As ComboBox = getCombo(key_for_c)
             alphabets.Add(key_for_c)
