@@ -202,23 +202,23 @@ Public Class Form2
     End Sub
 
     Public Sub save(ByVal configName As String)
-        Dim dirPath As String = Me.basePath
+        Dim filePath As String = Me.basePath
 
         If Not String.IsNullOrEmpty(configName) Then
             ' A name with ".dat" anywhere in it is used as given; any other name gets ".dat"
             ' added. For example, "urdu" is saved as "urdu.dat".
             If configName.Contains(".dat") Then
-                dirPath += configName
+                filePath += configName
             Else
-                dirPath += configName + ".dat"
+                filePath += configName + ".dat"
             End If
 
 
-            If File.Exists(dirPath) Then
-                File.Delete(dirPath)
+            If File.Exists(filePath) Then
+                File.Delete(filePath)
 
             End If
-            Dim sw As New StreamWriter(dirPath)
+            Dim sw As New StreamWriter(filePath)
             ' Asc("A") to Asc("Z") is 65 to 90, so 65 builds the name "AU". getCombo returns
             ' Nothing for a missing name, so each such box must exist on the form.
             For i As Integer = Asc("A") To Asc("Z")
