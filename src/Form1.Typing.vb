@@ -370,7 +370,7 @@ Partial Public Class Form1
         Return Nothing
     End Function
 
-    Function getKeyLabels(prefix As String, c As Integer) As Label
+    Function getKeyLabel(prefix As String, c As Integer) As Label
         Dim key As String = prefix & c.ToString
         For Each ctrl As Control In Me.Controls
 
@@ -385,9 +385,9 @@ Partial Public Class Form1
         Dim pic As PictureBox
         pic = getKeyPicture("pic", c)
         Dim lbl, lblU, lblC As Label
-        lbl = getKeyLabels("lbl", c)
-        lblU = getKeyLabels("lblU", c)
-        lblC = getKeyLabels("lblC", c)
+        lbl = getKeyLabel("lbl", c)
+        lblU = getKeyLabel("lblU", c)
+        lblC = getKeyLabel("lblC", c)
 
         ' Each pic control needs matching lbl, lblU and lblC controls of the same code, or the
         ' label updates below fail on Nothing.
@@ -410,9 +410,9 @@ Partial Public Class Form1
         Dim pic As PictureBox
         pic = getKeyPicture("pic", c)
         Dim lbl, lblU, lblC As Label
-        lbl = getKeyLabels("lbl", c)
-        lblU = getKeyLabels("lblU", c)
-        lblC = getKeyLabels("lblC", c)
+        lbl = getKeyLabel("lbl", c)
+        lblU = getKeyLabel("lblU", c)
+        lblC = getKeyLabel("lblC", c)
         ' This restores the unpressed look set by showKey, using the same naming rule.
         If Not IsNothing(pic) Then
             pic.BackgroundImage = My.Resources.Keyboard_Button

@@ -279,7 +279,7 @@ Public Class Form2
             Dim cu As ComboBox = getCombo(key_u)
             alphabets.Add(key_u)
             mappings.Add(cu.Text)
-            Dim lbU As Label = Form1.getKeyLabels("lblU", i)
+            Dim lbU As Label = Form1.getKeyLabel("lblU", i)
             lbU.Text = cu.Text
         Next
 
@@ -289,7 +289,7 @@ Public Class Form2
             alphabets.Add(key_l)
             mappings.Add(cl.Text)
 
-            Dim lb As Label = Form1.getKeyLabels("lbl", i)
+            Dim lb As Label = Form1.getKeyLabel("lbl", i)
             lb.Text = cl.Text
 
         Next
@@ -300,7 +300,7 @@ Public Class Form2
             Dim c As ComboBox = getCombo(key_for_c)
             alphabets.Add(key_for_c)
             mappings.Add(c.Text)
-            Dim lbC As Label = Form1.getKeyLabels("lblC", i)
+            Dim lbC As Label = Form1.getKeyLabel("lblC", i)
             lbC.Text = c.Text
         Next
 
@@ -311,7 +311,7 @@ Public Class Form2
             mappings.Add(c.Text)
             ' The digit loop passes 0 to 9 with the "lbl" prefix, while the lower-case loop passes
             ' 65 to 90 with the same prefix.
-            Dim lb As Label = Form1.getKeyLabels("lbl", i)
+            Dim lb As Label = Form1.getKeyLabel("lbl", i)
             lb.Text = c.Text
         Next
         ' The two lists run in parallel: entry n of englishList, a box name such as "AU" or "c0",
